@@ -1,9 +1,8 @@
 Public Class UrlForm
   Public Shared Sub ShowUrls(ByVal aHistory As String)
-    ' A match runs to the next carriage return, so any text after the address on the same line
-    ' becomes part of it.
+    ' A match runs to the next white space or line end, so the text after an address stays out of it.
     Dim matches = System.Text.RegularExpressions.Regex.Matches( _
-                  aHistory, "https?://[^\r]+", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+                  aHistory, "https?://[^\s]+", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
     Select Case matches.Count
       Case 0
         MessageBox.Show( _

@@ -15,14 +15,14 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub UrlsListsEachAddressToTheCarriageReturn()
+    Public Sub UrlsListsEachAddressToItsEnd()
         Using f As New MainForm
             f.Show()
-            f.Controls("txtHistory").Text = "see http://a.example/x for it" & vbCrLf & "https://b.example/y" & vbCrLf
+            f.Controls("txtHistory").Text = "see http://a.example/x for it" & vbCrLf & "https://b.example/y" & vbLf & "http://c.example/z"
             Press(f, "btnUrls")
             Using dlg = Application.OpenForms.OfType(Of UrlForm)().Single()
                 Assert.Equal("URLs", dlg.Text)
-                Assert.Equal({"http://a.example/x for it", "https://b.example/y"},
+                Assert.Equal({"http://a.example/x", "https://b.example/y", "http://c.example/z"},
                              dlg.Controls("FlowLayoutPanel1").Controls.Cast(Of LinkLabel)().Select(Function(l) l.Text))
             End Using
         End Using
